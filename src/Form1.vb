@@ -1,0 +1,420 @@
+Imports System.IO
+
+Public Class Form1
+
+    Private Sub Command3D1_Click(sender As Object, e As EventArgs) Handles Command3D1.Click
+        Try
+            Dim psi As New ProcessStartInfo() With {
+            .FileName = Path.Combine(mainDir, subDir(listIndex), programName(listIndex)),
+            .WorkingDirectory = Path.Combine(mainDir, subDir(listIndex))
+        }
+            Process.Start(psi)
+        Catch ex As FileNotFoundException
+            MsgBox("The specified program could not be found.")
+        Catch ex As UnauthorizedAccessException
+            MsgBox("You do not have permission to launch this program.")
+        Catch ex As Exception
+            MsgBox("An error occurred during the launch process: " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Command3D2_Click(sender As Object, e As EventArgs) Handles Command3D2.Click
+        MsgBox("Under construction!")
+    End Sub
+
+    Private Sub Command3D3_Click(sender As Object, e As EventArgs) Handles Command3D3.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Command3D4_Click(sender As Object, e As EventArgs) Handles Command3D4.Click
+        Dim gStr1 As String
+        Dim max As Integer
+        Dim gStr2 As String
+        Dim i As Integer
+
+        gStr1 = InputBox("Enter Find String", "Find")
+        ' Cancel also returns "", so it ends the search here.
+        If (gStr1 = "") Then
+            Exit Sub
+        End If
+
+        gStr2 = gStr1.ToUpper()
+        max = gStr2.Length
+
+
+        For i = 1 To 302
+
+            Dim stringsToCheck() As String = {gv0050(i), gv0066(i), gv007C(i), gv0092(i)}
+            For Each Str As String In stringsToCheck
+                ' Both sides are upper-cased, so the match ignores case. A hit can be in the name,
+                ' description or either of the last two fields.
+                If Str.Length >= max AndAlso Str.ToUpper().Contains(gStr2) Then
+                    ' Selecting the row also runs List1_SelectedIndexChanged, so the details shown
+                    ' follow the hit.
+                    List1.SelectedIndex = i - 1
+                    Dim response As MsgBoxResult = MsgBox("String Found--Find Next Occurence?", MsgBoxStyle.YesNo)
+                    If response = MsgBoxResult.No Then
+                        Exit Sub
+                    Else
+                        ' This leaves only the field loop, so each record is reported once before
+                        ' the search moves to the next record.
+                        Exit For
+                    End If
+                End If
+            Next Str
+
+
+        Next i
+        MsgBox("End of Search")
+    End Sub
+
+    Private Sub Command3D5_Click(sender As Object, e As EventArgs) Handles Command3D5.Click
+        Dim dest As String
+        Dim source As String
+
+        ' This depends on Label3 holding exactly "Business". Renaming that category text changes
+        ' which prefix length is used here.
+        If (Label3.Text <> "Business") Then
+            ' Business subDir values carry an 8-character prefix plus one separator, the others 4
+            ' plus one. For example, "UTIL\FOO" gives Left 4 = "UTIL" and Right(8 - 5 = 3) =
+            ' "FOO", so the archive is mainDir\ZIP\UTIL\FOO.ZIP. A subDir shorter than 5
+            ' characters (9 for Business) makes the length negative, and Strings.Right throws
+            ' outside the Try.
+            source = Path.Combine(mainDir, "ZIP", Strings.Left(subDir(listIndex), 4), Strings.Right(subDir(listIndex), Len(subDir(listIndex)) - 5))
+        Else
+            source = Path.Combine(mainDir, "ZIP", Strings.Left(subDir(listIndex), 8), Strings.Right(subDir(listIndex), Len(subDir(listIndex)) - 9))
+        End If
+
+        dest = InputBox("Please enter a destination", "Copy", "C:\")
+
+        If (dest = "") Then Exit Sub
+        ' A trailing backslash is added so the -d target is always a folder path.
+        If (Strings.Right(dest, 1) <> "\") Then dest = dest & "\"
+
+        Try
+            Dim unzip2 As String = Path.Combine(mainDir, "UNZIP.EXE")
+
+            ' Process.Start does not wait for UNZIP.EXE, so the message below only confirms that
+            ' the extractor started.
+            Process.Start(unzip2, source & ".ZIP -d " & dest)
+            MsgBox("Files copied successfully.")
+        Catch ex As Exception
+            MsgBox("Error copying files: " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub Command3D6_Click(sender As Object, e As EventArgs) Handles Command3D6.Click
+        MsgBox("Under construction!")
+    End Sub
+
+    Private Sub Command3D8_Click(sender As Object, e As EventArgs) Handles Command3D8.Click
+        Try
+            ' Ask the user for the destination directory
+            Dim gDisk As String = InputBox("Please enter a destination", "Copy", "C:\")
+
+            ' If the user presses cancel or doesn't enter anything, exit the subroutine
+            If gDisk = "" Then
+                Exit Sub
+            End If
+
+            ' Ensure the destination directory ends with a backslash
+            If Not gDisk.EndsWith("\") Then
+                gDisk &= "\"
+            End If
+
+            ' Get the source and destination file paths
+            Dim sourceFile As String = Path.Combine(File1.Path, File1.FileName)
+            Dim destinationFile As String = Path.Combine(gDisk, File1.FileName)
+
+            ' Check if the source file exists
+            If Not File.Exists(sourceFile) Then
+                MsgBox("The file to copy does not exist.")
+                Exit Sub
+            End If
+
+            ' Copy the file from the source to the destination
+            File.Copy(sourceFile, destinationFile, True)
+            MsgBox("The file has been copied successfully.")
+        Catch ex As Exception
+            MsgBox("An error occurred while copying the file: " & ex.Message)
+        End Try
+
+    End Sub
+
+    Private Sub File1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles File1.SelectedIndexChanged
+        ' gv000C becomes 1 after the first play. From then on, any earlier sound is stopped before
+        ' the next one starts.
+        If gv000C <> 0 Then My.Computer.Audio.Stop()
+
+        Dim soundPath As String = Path.Combine(mainDir, "sounds", File1.FileName)
+        ' Background play returns at once, so the selection change is not blocked.
+        My.Computer.Audio.Play(soundPath, AudioPlayMode.Background)
+        gv000C = 1
+        Label1.Text = File1.FileName
+    End Sub
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim sr As StreamReader
+        Dim i As Integer
+        Dim temp As String
+
+        mainDir = "C:\sharew~1"
+        File1.Path = mainDir & "\SOUNDS"
+
+        sr = New StreamReader(mainDir & "\SOURCE\UTILITY.TXT")
+
+        ' Each record is 8 lines: subDir, programName, gv003A, gv0050, gv0066, gv007C and gv0092,
+        ' then one skipped line. The count of 302 must match the records in UTILITY.TXT. If the
+        ' file is shorter, ReadLine returns Nothing for the missing slots.
+        For i = 1 To 302
+            subDir(i) = sr.ReadLine
+            programName(i) = sr.ReadLine
+            gv003A(i) = sr.ReadLine
+            gv0050(i) = sr.ReadLine
+            gv0066(i) = sr.ReadLine
+            gv007C(i) = sr.ReadLine
+            gv0092(i) = sr.ReadLine
+            temp = sr.ReadLine
+        Next i
+        sr.Close()
+
+        List1.Items.Clear()
+
+        For i = 1 To 302
+            List1.Items.Add(gv0050(i))
+        Next i
+
+        ' Items.Clear leaves no selection, so setting 0 always raises SelectedIndexChanged. That
+        ' fills the detail labels and listIndex.
+        List1.SelectedIndex = 0
+
+        Label3.Text = "Utilities"
+        ' The italic font marks the current category, which on load is Utilities to match
+        ' UTILITY.TXT.
+        Button12.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Italic)
+
+    End Sub
+
+    Private Sub List1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles List1.SelectedIndexChanged
+        Dim p As Integer
+        ' This turns the 0-based list index into the 1-based record number used by every array.
+        ' Row 0 is record 1.
+        p = List1.SelectedIndex + 1
+        Command3D1.Enabled = True
+
+        If (p > -1) Then
+            listIndex = p
+            Label1.Text = gv0050(p)
+            Label2.Text = gv0066(p)
+            ' A programName of "." marks a record with nothing to launch. Launch is re-enabled
+            ' above on every selection, so the record's own flag decides.
+            If (programName(p) = ".") Then
+                Command3D1.Enabled = False
+            End If
+            ' A "." in these fields means the value is blank.
+            If (gv007C(p) = ".") Then Label9.Text = "" Else Label9.Text = gv007C(p)
+            If (gv0092(p) = ".") Then Label7.Text = "" Else Label7.Text = gv0092(p)
+        End If
+    End Sub
+
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        Dim i As Integer
+        Dim temp As String
+
+        Command3D8.Visible = False
+        Command3D5.Visible = True
+        Command3D2.Enabled = True
+        Command3D1.Enabled = True
+        Command3D4.Enabled = True
+
+        List1.Visible = True
+        File1.Visible = False
+
+        Button8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Italic)
+        Button9.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Button10.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Button11.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Button12.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Label3.Text = "Business"
+
+        Dim sr As New StreamReader(mainDir & "\SOURCE\BUSINESS.TXT")
+
+        ' Only slots 1 to 49 are overwritten. Higher slots keep whatever the previously loaded
+        ' category put there.
+        For i = 1 To 49
+            subDir(i) = sr.ReadLine
+            programName(i) = sr.ReadLine
+            gv003A(i) = sr.ReadLine
+            gv0050(i) = sr.ReadLine
+            gv0066(i) = sr.ReadLine
+            gv007C(i) = sr.ReadLine
+            gv0092(i) = sr.ReadLine
+            temp = sr.ReadLine
+        Next i
+
+        sr.Close()
+
+        List1.Items.Clear()
+
+        For i = 1 To 49
+            List1.Items.Add(gv0050(i))
+        Next i
+
+        List1.SelectedIndex = 0
+
+    End Sub
+
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        Dim i As Integer
+        Dim temp As String
+
+        Command3D8.Visible = False
+        Command3D5.Visible = True
+        Command3D2.Enabled = True
+        Command3D1.Enabled = True
+        Command3D4.Enabled = True
+
+        List1.Visible = True
+        File1.Visible = False
+
+        Button8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Button9.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Italic)
+        Button10.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Button11.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Button12.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Label3.Text = "Communication"
+
+        Dim sr As New StreamReader(mainDir & "\SOURCE\COMM.TXT")
+
+        For i = 1 To 30
+            subDir(i) = sr.ReadLine
+            programName(i) = sr.ReadLine
+            gv003A(i) = sr.ReadLine
+            gv0050(i) = sr.ReadLine
+            gv0066(i) = sr.ReadLine
+            gv007C(i) = sr.ReadLine
+            gv0092(i) = sr.ReadLine
+            temp = sr.ReadLine
+        Next i
+        sr.Close()
+        List1.Items.Clear()
+
+        For i = 1 To 30
+            List1.Items.Add(gv0050(i))
+        Next i
+        List1.SelectedIndex = 0
+
+    End Sub
+
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
+        Dim i As Integer
+        Dim temp As String
+
+        Command3D8.Visible = False
+        Command3D5.Visible = True
+        Command3D2.Enabled = True
+        Command3D1.Enabled = True
+        Command3D4.Enabled = True
+
+        List1.Visible = True
+        File1.Visible = False
+
+        Button8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Button9.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Button10.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Italic)
+        Button11.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Button12.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Label3.Text = "Productivity"
+
+        Dim sr As New StreamReader(mainDir & "\SOURCE\PROD.TXT")
+
+        For i = 1 To 50
+            subDir(i) = sr.ReadLine
+            programName(i) = sr.ReadLine
+            gv003A(i) = sr.ReadLine
+            gv0050(i) = sr.ReadLine
+            gv0066(i) = sr.ReadLine
+            gv007C(i) = sr.ReadLine
+            gv0092(i) = sr.ReadLine
+            temp = sr.ReadLine
+        Next i
+        sr.Close()
+        List1.Items.Clear()
+
+        For i = 1 To 50
+            List1.Items.Add(gv0050(i))
+        Next i
+        List1.SelectedIndex = 0
+
+    End Sub
+
+    Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
+        ' The record arrays do not describe sound files, so Launch, Install and Find are disabled
+        ' while File1 is shown.
+        Command3D8.Visible = True
+        Command3D5.Visible = False
+        Command3D2.Enabled = False
+        Command3D1.Enabled = False
+        Command3D4.Enabled = False
+
+        Button8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Button9.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Button10.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Button11.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Italic)
+        Button12.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+
+        List1.Visible = False
+        File1.Visible = True
+        Label3.Text = "Sounds"
+        Label1.Text = " "
+        Label2.Text = " "
+        Label7.Text = " "
+        Label9.Text = " "
+
+    End Sub
+
+    Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
+        Dim i As Integer
+        Dim temp As String
+
+        Command3D8.Visible = False
+        Command3D5.Visible = True
+        Command3D2.Enabled = True
+        Command3D1.Enabled = True
+        Command3D4.Enabled = True
+
+        List1.Visible = True
+        File1.Visible = False
+
+        Button8.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Button9.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Button10.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Button11.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Regular)
+        Button12.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.0F, FontStyle.Italic)
+        Label3.Text = "Utilities"
+
+        Dim sr As New StreamReader(mainDir & "\SOURCE\UTILITY.TXT")
+
+        For i = 1 To 302
+            subDir(i) = sr.ReadLine
+            programName(i) = sr.ReadLine
+            gv003A(i) = sr.ReadLine
+            gv0050(i) = sr.ReadLine
+            gv0066(i) = sr.ReadLine
+            gv007C(i) = sr.ReadLine
+            gv0092(i) = sr.ReadLine
+            temp = sr.ReadLine
+        Next i
+
+        sr.Close()
+        List1.Items.Clear()
+
+        For i = 1 To 302
+            List1.Items.Add(gv0050(i))
+        Next i
+
+        List1.SelectedIndex = 0
+
+    End Sub
+
+End Class
