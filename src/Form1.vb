@@ -96,7 +96,9 @@ Public Class Form1
 
             ' Process.Start does not wait for UNZIP.EXE, so the message below only confirms that
             ' the extractor started.
-            Process.Start(unzip2, source & ".ZIP -d " & dest)
+            ' Mono reads a backslash in the arguments as an escape, so each is doubled to reach
+            ' UNZIP.EXE as it stands.
+            Process.Start(unzip2, (source & ".ZIP -d " & dest).Replace("\", "\\"))
             MsgBox("Files copied successfully.")
         Catch ex As Exception
             MsgBox("Error copying files: " & ex.Message)

@@ -10,12 +10,14 @@ Public MustInherit Class FormTest
     Implements IDisposable
 
     Protected Shared ReadOnly Copy As String = Path.Combine(Path.GetTempPath(), "nosound-data")
+    Protected Shared ReadOnly Destination As String = Path.Combine(Path.GetTempPath(), "nosound-out")
     Friend ReadOnly Form As New Form1
-    Private ReadOnly Answerer As New Timer With {.Interval = 50}
+    Private Answerer As New Timer
 
     Protected Sub New()
         Dim data As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../data"))
-        Run("rm -rf '" & Copy & "' && cp -RL --preserve=mode '" & data & "' '" & Copy & "' && ln -sfn '" & Copy & "' /sharew~1 && ln -sfn / C:")
+        Run("rm -rf '" & Copy & "' '" & Destination & "' && mkdir '" & Destination & "' && cp -RL --preserve=mode '" & data & "' '" & Copy &
+            "' && ln -sfn '" & Copy & "' /sharew~1 && ln -sfn / C:")
         Form.Show()
         Application.DoEvents()
     End Sub
@@ -28,32 +30,46 @@ Public MustInherit Class FormTest
 
     ''' <summary>
     ''' Answers in turn the dialogs that the next click opens: an InputBox gets its reply typed in
-    ''' and OK pressed, a MsgBox gets the button whose caption is the reply pressed. Returns the
-    ''' prompts and messages that they showed.
+    ''' and OK pressed, a MsgBox gets the button whose caption is the reply pressed, and a dialog
+    ''' past the replies is closed. Returns the prompts and messages that they showed.
     ''' </summary>
     Protected Function Answer(ParamArray replies As String()) As List(Of String)
         Dim shown As New List(Of String)
         Dim pending As New Queue(Of String)(replies)
         Dim answered As New HashSet(Of Form)
+        Answerer.Dispose()
+        Answerer = New Timer With {.Interval = 50}
         AddHandler Answerer.Tick,
             Sub()
                 For Each dialog As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If dialog Is Form OrElse answered.Contains(dialog) OrElse pending.Count = 0 Then Continue For
-                    answered.Add(dialog)
-                    Dim reply As String = pending.Dequeue()
+                    If dialog Is Form OrElse Not answered.Add(dialog) Then Continue For
+                    Dim reply As String = If(pending.Count > 0, pending.Dequeue(), Nothing)
                     Dim entry As TextBox = dialog.Controls.OfType(Of TextBox).FirstOrDefault()
                     If entry Is Nothing Then
                         shown.Add(CStr(dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog)))
                     Else
                         shown.Add(dialog.Controls.OfType(Of Label).First().Text)
                         entry.Text = reply
-                        reply = "OK"
+                        If reply IsNot Nothing Then reply = "OK"
                     End If
-                    dialog.Controls.OfType(Of Button).First(Function(b) b.Text = reply).PerformClick()
+                    If reply Is Nothing Then
+                        dialog.Close()
+                    Else
+                        dialog.Controls.OfType(Of Button).First(Function(b) b.Text = reply).PerformClick()
+                    End If
                 Next
             End Sub
         Answerer.Start()
         Return shown
+    End Function
+
+    ''' <summary>Waits up to ten seconds for a file that a started process writes.</summary>
+    Protected Shared Function Arrives(file As String) As Boolean
+        For tries As Integer = 1 To 100
+            If IO.File.Exists(file) Then Return True
+            Threading.Thread.Sleep(100)
+        Next
+        Return False
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
