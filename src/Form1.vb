@@ -19,7 +19,7 @@ Public Class Form1
     End Sub
 
     Private Sub Command3D2_Click(sender As Object, e As EventArgs) Handles Command3D2.Click
-        MsgBox("Under construction!")
+        createStartMenuEntry(Path.Combine(mainDir, subDir(listIndex), programName(listIndex)), gv0066(listIndex), gv0050(listIndex), Label3.Text)
     End Sub
 
     Private Sub Command3D3_Click(sender As Object, e As EventArgs) Handles Command3D3.Click
@@ -42,7 +42,7 @@ Public Class Form1
         max = gStr2.Length
 
 
-        For i = 1 To 302
+        For i = 1 To List1.Items.Count
 
             Dim stringsToCheck() As String = {gv0050(i), gv0066(i), gv007C(i), gv0092(i)}
             For Each Str As String In stringsToCheck

@@ -5,6 +5,14 @@ Public Class ActionTests
     Inherits FormTest
 
     <Fact>
+    Public Sub InstallIconSavesShortcutUnderCategory()
+        Run("rm -rf c:*")
+        Form.Command3D2.PerformClick()
+        Assert.Equal({Path.Combine("C:\sharew~1", "UTIL\U001", "U001.EXE"), "Sample tool 1."},
+                     File.ReadAllLines("c:/jsmith/start menu/Programs/Utilities/Shortcut to Utility 001.lnk"))
+    End Sub
+
+    <Fact>
     Public Sub LaunchStartsProgramInItsFolder()
         Dim folder As String = Path.Combine(Copy, "UTIL", "U001")
         File.WriteAllText(Path.Combine(folder, "U001.EXE"), "#!/bin/sh" & vbLf & "pwd -P > launched" & vbLf)

@@ -51,4 +51,12 @@ Public Class CatalogueTests
         Form.Command3D4.PerformClick()
         Assert.Equal({"Enter Find String"}, shown)
     End Sub
+
+    <Fact>
+    Public Sub FindWalksOnlyTheRowsOfSmallerCategory()
+        Form.Button9.PerformClick()
+        Dim shown = Answer("Utility 300", "OK")
+        Form.Command3D4.PerformClick()
+        Assert.Equal({"Enter Find String", "End of Search"}, shown)
+    End Sub
 End Class

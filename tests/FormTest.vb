@@ -20,6 +20,7 @@ Public MustInherit Class FormTest
             "' && ln -sfn '" & Copy & "' /sharew~1 && ln -sfn / C:")
         Form.Show()
         Application.DoEvents()
+        Answer()
     End Sub
 
     Protected Shared Sub Run(command As String)
