@@ -33,16 +33,13 @@ Public Class CatalogueTests
     End Sub
 
     <Fact>
-    Public Sub FindWalksHitsUntilNo()
+    Public Sub FindWalksHitsToNoOrEndAndEmptyEntryCancels()
         Dim shown = Answer("utility 00", "Yes", "No")
         Form.Command3D4.PerformClick()
         Assert.Equal({"Enter Find String", "String Found--Find Next Occurence?", "String Found--Find Next Occurence?"}, shown)
         Assert.Equal("Utility 002", Form.Label1.Text)
-    End Sub
 
-    <Fact>
-    Public Sub FindEndsInEndOfSearchAndEmptyEntryCancels()
-        Dim shown = Answer("UTILITY 302", "Yes", "OK")
+        shown = Answer("UTILITY 302", "Yes", "OK")
         Form.Command3D4.PerformClick()
         Assert.Equal({"Enter Find String", "String Found--Find Next Occurence?", "End of Search"}, shown)
         Assert.Equal(301, Form.List1.SelectedIndex)

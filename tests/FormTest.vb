@@ -4,20 +4,24 @@ Imports System.IO
 
 ''' <summary>
 ''' Lays out the paths as the README's start does, on a fresh copy of data/: /sharew~1 links to the
-''' copy and the working folder's C: links to /. Then opens Form1 as the program shows it.
+''' copy and the working folder's C: links to /. Then shows the main form that the program makes.
 ''' </summary>
 Public MustInherit Class FormTest
     Implements IDisposable
 
     Protected Shared ReadOnly Copy As String = Path.Combine(Path.GetTempPath(), "nosound-data")
     Protected Shared ReadOnly Destination As String = Path.Combine(Path.GetTempPath(), "nosound-out")
-    Friend ReadOnly Form As New Form1
+    Friend ReadOnly Form As Form1
     Private Answerer As New Timer
 
     Protected Sub New()
         Dim data As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../data"))
         Run("rm -rf '" & Copy & "' '" & Destination & "' && mkdir '" & Destination & "' && cp -RL --preserve=mode '" & data & "' '" & Copy &
             "' && ln -sfn '" & Copy & "' /sharew~1 && ln -sfn / C:")
+        Dim program As Object = NoSound.My.MyProject.Application
+        Dim hidden As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        program.GetType().GetMethod("OnCreateMainForm", hidden).Invoke(program, Nothing)
+        Form = CType(program.GetType().GetProperty("MainForm", hidden).GetValue(program), Form1)
         Form.Show()
         Application.DoEvents()
         Answer()
