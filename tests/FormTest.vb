@@ -13,15 +13,15 @@ Public MustInherit Class FormTest
     Protected Shared ReadOnly Destination As String = Path.Combine(Path.GetTempPath(), "nosound-out")
     Friend ReadOnly Form As Form1
     Private Answerer As New Timer
+    Private Const Hidden As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
 
     Protected Sub New()
         Dim data As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../data"))
         Run("rm -rf '" & Copy & "' '" & Destination & "' && mkdir '" & Destination & "' && cp -RL --preserve=mode '" & data & "' '" & Copy &
             "' && ln -sfn '" & Copy & "' /sharew~1 && ln -sfn / C:")
         Dim program As Object = NoSound.My.MyProject.Application
-        Dim hidden As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        program.GetType().GetMethod("OnCreateMainForm", hidden).Invoke(program, Nothing)
-        Form = CType(program.GetType().GetProperty("MainForm", hidden).GetValue(program), Form1)
+        program.GetType().GetMethod("OnCreateMainForm", Hidden).Invoke(program, Nothing)
+        Form = CType(program.GetType().GetProperty("MainForm", Hidden).GetValue(program), Form1)
         Form.Show()
         Application.DoEvents()
         Answer()
@@ -51,7 +51,7 @@ Public MustInherit Class FormTest
                     Dim reply As String = If(pending.Count > 0, pending.Dequeue(), Nothing)
                     Dim entry As TextBox = dialog.Controls.OfType(Of TextBox).FirstOrDefault()
                     If entry Is Nothing Then
-                        shown.Add(CStr(dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog)))
+                        shown.Add(CStr(dialog.GetType().GetField("msgbox_text", Hidden).GetValue(dialog)))
                     Else
                         shown.Add(dialog.Controls.OfType(Of Label).First().Text)
                         entry.Text = reply
