@@ -204,7 +204,7 @@ Public Class Form1
         p = List1.SelectedIndex + 1
         Command3D1.Enabled = True
 
-        If (p > -1) Then
+        If (p > 0) Then
             listIndex = p
             Label1.Text = gv0050(p)
             Label2.Text = gv0066(p)

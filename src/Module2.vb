@@ -13,7 +13,6 @@ Module Module2
         Dim startMenuPath As String =
                 Environment.GetFolderPath(
                     Environment.SpecialFolder.CommonStartMenu)
-        startMenuPath = "c:\jsmith\start menu"
 
         ' Define the directory for your shortcut
         Dim shortcutDirectory As String =

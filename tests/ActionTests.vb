@@ -6,10 +6,11 @@ Public Class ActionTests
 
     <Fact>
     Public Sub InstallIconSavesShortcutUnderCategory()
-        Run("rm -rf c:*")
+        Dim programs As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonStartMenu), "Programs")
+        Run("rm -rf '" & programs & "'")
         Form.Command3D2.PerformClick()
         Assert.Equal({Path.Combine("C:\sharew~1", "UTIL\U001", "U001.EXE"), "Sample tool 1."},
-                     File.ReadAllLines("c:/jsmith/start menu/Programs/Utilities/Shortcut to Utility 001.lnk"))
+                     File.ReadAllLines(Path.Combine(programs, "Utilities", "Shortcut to Utility 001.lnk")))
     End Sub
 
     <Fact>
