@@ -19,7 +19,7 @@ Public Class Form1
     End Sub
 
     Private Sub Command3D2_Click(sender As Object, e As EventArgs) Handles Command3D2.Click
-        createStartMenuEntry(Path.Combine(mainDir, subDir(listIndex), programName(listIndex)), gv0066(listIndex), gv0050(listIndex), Label3.Text)
+        createStartMenuEntry(Path.Combine(mainDir, subDir(listIndex), programName(listIndex)), programDescription(listIndex), programTitle(listIndex), Label3.Text)
     End Sub
 
     Private Sub Command3D3_Click(sender As Object, e As EventArgs) Handles Command3D3.Click
@@ -44,10 +44,10 @@ Public Class Form1
 
         For i = 1 To List1.Items.Count
 
-            Dim stringsToCheck() As String = {gv0050(i), gv0066(i), gv007C(i), gv0092(i)}
+            Dim stringsToCheck() As String = {programTitle(i), programDescription(i), sharewareFee(i), programAuthor(i)}
             For Each Str As String In stringsToCheck
-                ' Both sides are upper-cased, so the match ignores case. A hit can be in the name,
-                ' description or either of the last two fields.
+                ' Both sides are upper-cased, so the match ignores case. A hit can be in the title,
+                ' description, fee or author.
                 If Str.Length >= max AndAlso Str.ToUpper().Contains(gStr2) Then
                     ' Selecting the row also runs List1_SelectedIndexChanged, so the details shown
                     ' follow the hit.
@@ -144,14 +144,14 @@ Public Class Form1
     End Sub
 
     Private Sub File1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles File1.SelectedIndexChanged
-        ' gv000C becomes 1 after the first play. From then on, any earlier sound is stopped before
-        ' the next one starts.
-        If gv000C <> 0 Then My.Computer.Audio.Stop()
+        ' soundStarted becomes 1 after the first play. From then on, any earlier sound is stopped
+        ' before the next one starts.
+        If soundStarted <> 0 Then My.Computer.Audio.Stop()
 
         Dim soundPath As String = Path.Combine(mainDir, "sounds", File1.FileName)
         ' Background play returns at once, so the selection change is not blocked.
         My.Computer.Audio.Play(soundPath, AudioPlayMode.Background)
-        gv000C = 1
+        soundStarted = 1
         Label1.Text = File1.FileName
     End Sub
 
@@ -165,17 +165,17 @@ Public Class Form1
 
         sr = New StreamReader(mainDir & "\SOURCE\UTILITY.TXT")
 
-        ' Each record is 8 lines: subDir, programName, gv003A, gv0050, gv0066, gv007C and gv0092,
-        ' then one skipped line. The count of 302 must match the records in UTILITY.TXT. If the
+        ' Each record is 8 lines: subDir, programName, gv003A, programTitle, programDescription,
+        ' sharewareFee and programAuthor, then one skipped line. The count of 302 must match the records in UTILITY.TXT. If the
         ' file is shorter, ReadLine returns Nothing for the missing slots.
         For i = 1 To 302
             subDir(i) = sr.ReadLine
             programName(i) = sr.ReadLine
             gv003A(i) = sr.ReadLine
-            gv0050(i) = sr.ReadLine
-            gv0066(i) = sr.ReadLine
-            gv007C(i) = sr.ReadLine
-            gv0092(i) = sr.ReadLine
+            programTitle(i) = sr.ReadLine
+            programDescription(i) = sr.ReadLine
+            sharewareFee(i) = sr.ReadLine
+            programAuthor(i) = sr.ReadLine
             temp = sr.ReadLine
         Next i
         sr.Close()
@@ -183,7 +183,7 @@ Public Class Form1
         List1.Items.Clear()
 
         For i = 1 To 302
-            List1.Items.Add(gv0050(i))
+            List1.Items.Add(programTitle(i))
         Next i
 
         ' Items.Clear leaves no selection, so setting 0 always raises SelectedIndexChanged. That
@@ -206,16 +206,16 @@ Public Class Form1
 
         If (p > 0) Then
             listIndex = p
-            Label1.Text = gv0050(p)
-            Label2.Text = gv0066(p)
+            Label1.Text = programTitle(p)
+            Label2.Text = programDescription(p)
             ' A programName of "." marks a record with nothing to launch. Launch is re-enabled
             ' above on every selection, so the record's own flag decides.
             If (programName(p) = ".") Then
                 Command3D1.Enabled = False
             End If
             ' A "." in these fields means the value is blank.
-            If (gv007C(p) = ".") Then Label9.Text = "" Else Label9.Text = gv007C(p)
-            If (gv0092(p) = ".") Then Label7.Text = "" Else Label7.Text = gv0092(p)
+            If (sharewareFee(p) = ".") Then Label9.Text = "" Else Label9.Text = sharewareFee(p)
+            If (programAuthor(p) = ".") Then Label7.Text = "" Else Label7.Text = programAuthor(p)
         End If
     End Sub
 
@@ -247,10 +247,10 @@ Public Class Form1
             subDir(i) = sr.ReadLine
             programName(i) = sr.ReadLine
             gv003A(i) = sr.ReadLine
-            gv0050(i) = sr.ReadLine
-            gv0066(i) = sr.ReadLine
-            gv007C(i) = sr.ReadLine
-            gv0092(i) = sr.ReadLine
+            programTitle(i) = sr.ReadLine
+            programDescription(i) = sr.ReadLine
+            sharewareFee(i) = sr.ReadLine
+            programAuthor(i) = sr.ReadLine
             temp = sr.ReadLine
         Next i
 
@@ -259,7 +259,7 @@ Public Class Form1
         List1.Items.Clear()
 
         For i = 1 To 49
-            List1.Items.Add(gv0050(i))
+            List1.Items.Add(programTitle(i))
         Next i
 
         List1.SelectedIndex = 0
@@ -292,17 +292,17 @@ Public Class Form1
             subDir(i) = sr.ReadLine
             programName(i) = sr.ReadLine
             gv003A(i) = sr.ReadLine
-            gv0050(i) = sr.ReadLine
-            gv0066(i) = sr.ReadLine
-            gv007C(i) = sr.ReadLine
-            gv0092(i) = sr.ReadLine
+            programTitle(i) = sr.ReadLine
+            programDescription(i) = sr.ReadLine
+            sharewareFee(i) = sr.ReadLine
+            programAuthor(i) = sr.ReadLine
             temp = sr.ReadLine
         Next i
         sr.Close()
         List1.Items.Clear()
 
         For i = 1 To 30
-            List1.Items.Add(gv0050(i))
+            List1.Items.Add(programTitle(i))
         Next i
         List1.SelectedIndex = 0
 
@@ -334,17 +334,17 @@ Public Class Form1
             subDir(i) = sr.ReadLine
             programName(i) = sr.ReadLine
             gv003A(i) = sr.ReadLine
-            gv0050(i) = sr.ReadLine
-            gv0066(i) = sr.ReadLine
-            gv007C(i) = sr.ReadLine
-            gv0092(i) = sr.ReadLine
+            programTitle(i) = sr.ReadLine
+            programDescription(i) = sr.ReadLine
+            sharewareFee(i) = sr.ReadLine
+            programAuthor(i) = sr.ReadLine
             temp = sr.ReadLine
         Next i
         sr.Close()
         List1.Items.Clear()
 
         For i = 1 To 50
-            List1.Items.Add(gv0050(i))
+            List1.Items.Add(programTitle(i))
         Next i
         List1.SelectedIndex = 0
 
@@ -401,10 +401,10 @@ Public Class Form1
             subDir(i) = sr.ReadLine
             programName(i) = sr.ReadLine
             gv003A(i) = sr.ReadLine
-            gv0050(i) = sr.ReadLine
-            gv0066(i) = sr.ReadLine
-            gv007C(i) = sr.ReadLine
-            gv0092(i) = sr.ReadLine
+            programTitle(i) = sr.ReadLine
+            programDescription(i) = sr.ReadLine
+            sharewareFee(i) = sr.ReadLine
+            programAuthor(i) = sr.ReadLine
             temp = sr.ReadLine
         Next i
 
@@ -412,7 +412,7 @@ Public Class Form1
         List1.Items.Clear()
 
         For i = 1 To 302
-            List1.Items.Add(gv0050(i))
+            List1.Items.Add(programTitle(i))
         Next i
 
         List1.SelectedIndex = 0

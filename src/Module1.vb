@@ -6,10 +6,10 @@ Module Module1
     Public subDir(320) As String 'sub directories
     Public programName(320) As String 'program names
     Public gv003A(320) As String
-    Public gv0050(320) As String
-    Public gv0066(320) As String
-    Public gv007C(320) As String
-    Public gv0092(320) As String
+    Public programTitle(320) As String
+    Public programDescription(320) As String
+    Public sharewareFee(320) As String
+    Public programAuthor(320) As String
     Public listIndex As Integer
-    Public gv000C As Integer 'used for the operation to set up a new program
+    Public soundStarted As Integer '1 once a sound has been played
 End Module
