@@ -158,7 +158,6 @@ Public Class Form1
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim sr As StreamReader
         Dim i As Integer
-        Dim temp As String
 
         mainDir = "C:\sharew~1"
         File1.Path = mainDir & "\SOUNDS"
@@ -176,7 +175,7 @@ Public Class Form1
             programDescription(i) = sr.ReadLine
             sharewareFee(i) = sr.ReadLine
             programAuthor(i) = sr.ReadLine
-            temp = sr.ReadLine
+            sr.ReadLine()
         Next i
         sr.Close()
 
@@ -221,7 +220,6 @@ Public Class Form1
 
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         Dim i As Integer
-        Dim temp As String
 
         Command3D8.Visible = False
         Command3D5.Visible = True
@@ -251,7 +249,7 @@ Public Class Form1
             programDescription(i) = sr.ReadLine
             sharewareFee(i) = sr.ReadLine
             programAuthor(i) = sr.ReadLine
-            temp = sr.ReadLine
+            sr.ReadLine()
         Next i
 
         sr.Close()
@@ -268,7 +266,6 @@ Public Class Form1
 
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         Dim i As Integer
-        Dim temp As String
 
         Command3D8.Visible = False
         Command3D5.Visible = True
@@ -296,7 +293,7 @@ Public Class Form1
             programDescription(i) = sr.ReadLine
             sharewareFee(i) = sr.ReadLine
             programAuthor(i) = sr.ReadLine
-            temp = sr.ReadLine
+            sr.ReadLine()
         Next i
         sr.Close()
         List1.Items.Clear()
@@ -310,7 +307,6 @@ Public Class Form1
 
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         Dim i As Integer
-        Dim temp As String
 
         Command3D8.Visible = False
         Command3D5.Visible = True
@@ -338,7 +334,7 @@ Public Class Form1
             programDescription(i) = sr.ReadLine
             sharewareFee(i) = sr.ReadLine
             programAuthor(i) = sr.ReadLine
-            temp = sr.ReadLine
+            sr.ReadLine()
         Next i
         sr.Close()
         List1.Items.Clear()
@@ -377,7 +373,6 @@ Public Class Form1
 
     Private Sub Button12_Click(sender As Object, e As EventArgs) Handles Button12.Click
         Dim i As Integer
-        Dim temp As String
 
         Command3D8.Visible = False
         Command3D5.Visible = True
@@ -405,7 +400,7 @@ Public Class Form1
             programDescription(i) = sr.ReadLine
             sharewareFee(i) = sr.ReadLine
             programAuthor(i) = sr.ReadLine
-            temp = sr.ReadLine
+            sr.ReadLine()
         Next i
 
         sr.Close()
