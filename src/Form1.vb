@@ -27,19 +27,19 @@ Public Class Form1
     End Sub
 
     Private Sub Command3D4_Click(sender As Object, e As EventArgs) Handles Command3D4.Click
-        Dim gStr1 As String
+        Dim findText As String
         Dim max As Integer
-        Dim gStr2 As String
+        Dim upperFindText As String
         Dim i As Integer
 
-        gStr1 = InputBox("Enter Find String", "Find")
+        findText = InputBox("Enter Find String", "Find")
         ' Cancel also returns "", so it ends the search here.
-        If (gStr1 = "") Then
+        If (findText = "") Then
             Exit Sub
         End If
 
-        gStr2 = gStr1.ToUpper()
-        max = gStr2.Length
+        upperFindText = findText.ToUpper()
+        max = upperFindText.Length
 
 
         For i = 1 To List1.Items.Count
@@ -48,7 +48,7 @@ Public Class Form1
             For Each Str As String In stringsToCheck
                 ' Both sides are upper-cased, so the match ignores case. A hit can be in the title,
                 ' description, fee or author.
-                If Str.Length >= max AndAlso Str.ToUpper().Contains(gStr2) Then
+                If Str.Length >= max AndAlso Str.ToUpper().Contains(upperFindText) Then
                     ' Selecting the row also runs List1_SelectedIndexChanged, so the details shown
                     ' follow the hit.
                     List1.SelectedIndex = i - 1
@@ -92,13 +92,13 @@ Public Class Form1
         If (Strings.Right(dest, 1) <> "\") Then dest = dest & "\"
 
         Try
-            Dim unzip2 As String = Path.Combine(mainDir, "UNZIP.EXE")
+            Dim unzipPath As String = Path.Combine(mainDir, "UNZIP.EXE")
 
             ' Process.Start does not wait for UNZIP.EXE, so the message below only confirms that
             ' the extractor started.
             ' Mono reads a backslash in the arguments as an escape, so each is doubled to reach
             ' UNZIP.EXE as it stands.
-            Process.Start(unzip2, (source & ".ZIP -d " & dest).Replace("\", "\\"))
+            Process.Start(unzipPath, (source & ".ZIP -d " & dest).Replace("\", "\\"))
             MsgBox("Files copied successfully.")
         Catch ex As Exception
             MsgBox("Error copying files: " & ex.Message)
@@ -112,21 +112,21 @@ Public Class Form1
     Private Sub Command3D8_Click(sender As Object, e As EventArgs) Handles Command3D8.Click
         Try
             ' Ask the user for the destination directory
-            Dim gDisk As String = InputBox("Please enter a destination", "Copy", "C:\")
+            Dim destDir As String = InputBox("Please enter a destination", "Copy", "C:\")
 
             ' If the user presses cancel or doesn't enter anything, exit the subroutine
-            If gDisk = "" Then
+            If destDir = "" Then
                 Exit Sub
             End If
 
             ' Ensure the destination directory ends with a backslash
-            If Not gDisk.EndsWith("\") Then
-                gDisk &= "\"
+            If Not destDir.EndsWith("\") Then
+                destDir &= "\"
             End If
 
             ' Get the source and destination file paths
             Dim sourceFile As String = Path.Combine(File1.Path, File1.FileName)
-            Dim destinationFile As String = Path.Combine(gDisk, File1.FileName)
+            Dim destinationFile As String = Path.Combine(destDir, File1.FileName)
 
             ' Check if the source file exists
             If Not File.Exists(sourceFile) Then
