@@ -165,8 +165,9 @@ Public Class Form1
         sr = New StreamReader(mainDir & "\SOURCE\UTILITY.TXT")
 
         ' Each record is 8 lines: subDir, programName, gv003A, programTitle, programDescription,
-        ' sharewareFee and programAuthor, then one skipped line. The count of 302 must match the records in UTILITY.TXT. If the
-        ' file is shorter, ReadLine returns Nothing for the missing slots.
+        ' sharewareFee and programAuthor, then one skipped line. The count of 302 must match the
+        ' records in UTILITY.TXT. If the file is shorter, ReadLine returns Nothing for the missing
+        ' slots.
         For i = 1 To 302
             subDir(i) = sr.ReadLine
             programName(i) = sr.ReadLine
